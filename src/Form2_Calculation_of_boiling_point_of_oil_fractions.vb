@@ -89,7 +89,7 @@ Public Class Form2_Calculation_of_boiling_point_of_oil_fractions
         Dim Temperature_Step As Integer
         Dim D9 As Single = 0
         Dim T_Begin_B As Integer = CInt(DataGridView1.Rows(0).Cells(3).Value)
-        Dim T_End_T As Integer = CInt(DataGridView1.Rows(N - 1).Cells(3).Value)
+        Dim T_End_T As Integer = CInt(DataGridView1.Rows(N).Cells(3).Value)
         ' Upward scan in whole degrees for the first temperature where the sum of Kp(i)·X'f(i)
         ' reaches 1, shown as the start of boiling; if none does, TextBox_Begin_T keeps its
         ' previous text.
@@ -112,7 +112,7 @@ Public Class Form2_Calculation_of_boiling_point_of_oil_fractions
         Next
         Dim D10 As Single = 0
         T_Begin_B = CInt(DataGridView1.Rows(0).Cells(3).Value)
-        T_End_T = CInt(DataGridView1.Rows(N - 1).Cells(3).Value)
+        T_End_T = CInt(DataGridView1.Rows(N).Cells(3).Value)
         ' Downward scan for the first temperature where the sum of X'f(i) / Kp(i) reaches 1, shown
         ' as the end of boiling; setting the variable to the lower bound ends the scan the same
         ' way.
@@ -275,7 +275,7 @@ Public Class Form2_Calculation_of_boiling_point_of_oil_fractions
         N1 = DataGridView1.Rows.Count - 1
         ' Every write appends, so repeated reports accumulate in the same file.
         My.Computer.FileSystem.WriteAllText(TextBox_Path.Text, (Chr(13) & Chr(10)), True)
-        My.Computer.FileSystem.WriteAllText(TextBox_Path.Text, (" No     M(i)    Xf(i)     X'f(i)        T(i)     P(i)            Kp(i)          d(i)      X'(i)          Y'(i)            X(i)           Y(i)"), True)
+        My.Computer.FileSystem.WriteAllText(TextBox_Path.Text, (" No     M(i)    Xf(i)     T(i)          d(i)     X'f(i)          P(i)           Kp(i)     X'(i)          Y'(i)            X(i)           Y(i)"), True)
         My.Computer.FileSystem.WriteAllText(TextBox_Path.Text, (Chr(13) & Chr(10)), True)
         My.Computer.FileSystem.WriteAllText(TextBox_Path.Text, ("---------------------------------------------------------------------------------------------------------------------------------------------"), True)
         My.Computer.FileSystem.WriteAllText(TextBox_Path.Text, (Chr(13) & Chr(10)), True)
