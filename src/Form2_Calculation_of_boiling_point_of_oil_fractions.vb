@@ -8,7 +8,7 @@ Public Class Form2_Calculation_of_boiling_point_of_oil_fractions
         ' Rows are rebuilt on every change; one row per component plus a final "SUM :" row, which
         ' the calculation fills with totals at index N+1.
         DataGridView1.Rows.Clear()
-        If TextBox_Components_N.Text <> "" Then
+        If IsNumeric(TextBox_Components_N.Text) Then
             Dim N1 As Integer = Int(TextBox_Components_N.Text) - 1
             For I = 0 To N1
                 DataGridView1.Rows.Add()
