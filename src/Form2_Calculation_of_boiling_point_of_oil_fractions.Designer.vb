@@ -55,10 +55,10 @@ Partial Class Form2_Calculation_of_boiling_point_of_oil_fractions
         Me.X_Fi = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.Pi = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.Kpi = New System.Windows.Forms.DataGridViewTextBoxColumn()
-        Me.Thirteen = New System.Windows.Forms.DataGridViewTextBoxColumn()
-        Me.Forteen = New System.Windows.Forms.DataGridViewTextBoxColumn()
-        Me.Sixteen = New System.Windows.Forms.DataGridViewTextBoxColumn()
-        Me.Eighteen = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.X_i = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Y_i = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Xi = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Yi = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.Label8 = New System.Windows.Forms.Label()
         Me.Label3 = New System.Windows.Forms.Label()
         Me.Label7 = New System.Windows.Forms.Label()
@@ -159,7 +159,7 @@ Partial Class Form2_Calculation_of_boiling_point_of_oil_fractions
         DataGridViewCellStyle135.SelectionForeColor = System.Drawing.SystemColors.HighlightText
         DataGridViewCellStyle135.WrapMode = System.Windows.Forms.DataGridViewTriState.[True]
         Me.DataGridView1.ColumnHeadersDefaultCellStyle = DataGridViewCellStyle135
-        Me.DataGridView1.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.N, Me.Mi, Me.XFi, Me.Ti, Me.di, Me.X_Fi, Me.Pi, Me.Kpi, Me.Thirteen, Me.Forteen, Me.Sixteen, Me.Eighteen})
+        Me.DataGridView1.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.N, Me.Mi, Me.XFi, Me.Ti, Me.di, Me.X_Fi, Me.Pi, Me.Kpi, Me.X_i, Me.Y_i, Me.Xi, Me.Yi})
         Me.DataGridView1.Location = New System.Drawing.Point(11, 202)
         Me.DataGridView1.Margin = New System.Windows.Forms.Padding(2)
         Me.DataGridView1.Name = "DataGridView1"
@@ -260,57 +260,57 @@ Partial Class Form2_Calculation_of_boiling_point_of_oil_fractions
         Me.Kpi.ToolTipText = "Constant of Phase Equilibrium"
         Me.Kpi.Width = 60
         '
-        'Thirteen
+        'X_i
         '
         DataGridViewCellStyle140.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleRight
         DataGridViewCellStyle140.BackColor = System.Drawing.Color.Silver
         DataGridViewCellStyle140.Format = "N4"
         DataGridViewCellStyle140.NullValue = Nothing
-        Me.Thirteen.DefaultCellStyle = DataGridViewCellStyle140
-        Me.Thirteen.HeaderText = "X'(i)"
-        Me.Thirteen.Name = "Thirteen"
-        Me.Thirteen.ReadOnly = True
-        Me.Thirteen.ToolTipText = "Mole Fraction of Component in Liquid"
-        Me.Thirteen.Width = 60
+        Me.X_i.DefaultCellStyle = DataGridViewCellStyle140
+        Me.X_i.HeaderText = "X'(i)"
+        Me.X_i.Name = "X_i"
+        Me.X_i.ReadOnly = True
+        Me.X_i.ToolTipText = "Mole Fraction of Component in Liquid"
+        Me.X_i.Width = 60
         '
-        'Forteen
+        'Y_i
         '
         DataGridViewCellStyle141.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleRight
         DataGridViewCellStyle141.BackColor = System.Drawing.Color.Silver
         DataGridViewCellStyle141.Format = "N4"
         DataGridViewCellStyle141.NullValue = Nothing
-        Me.Forteen.DefaultCellStyle = DataGridViewCellStyle141
-        Me.Forteen.HeaderText = "Y'(i)"
-        Me.Forteen.Name = "Forteen"
-        Me.Forteen.ReadOnly = True
-        Me.Forteen.ToolTipText = "Mole Fraction of Component in Vapour"
-        Me.Forteen.Width = 60
+        Me.Y_i.DefaultCellStyle = DataGridViewCellStyle141
+        Me.Y_i.HeaderText = "Y'(i)"
+        Me.Y_i.Name = "Y_i"
+        Me.Y_i.ReadOnly = True
+        Me.Y_i.ToolTipText = "Mole Fraction of Component in Vapour"
+        Me.Y_i.Width = 60
         '
-        'Sixteen
+        'Xi
         '
         DataGridViewCellStyle142.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleRight
         DataGridViewCellStyle142.BackColor = System.Drawing.Color.Silver
         DataGridViewCellStyle142.Format = "N4"
         DataGridViewCellStyle142.NullValue = Nothing
-        Me.Sixteen.DefaultCellStyle = DataGridViewCellStyle142
-        Me.Sixteen.HeaderText = "X(i)"
-        Me.Sixteen.Name = "Sixteen"
-        Me.Sixteen.ReadOnly = True
-        Me.Sixteen.ToolTipText = "Mass Fraction of Component in Liquid"
-        Me.Sixteen.Width = 60
+        Me.Xi.DefaultCellStyle = DataGridViewCellStyle142
+        Me.Xi.HeaderText = "X(i)"
+        Me.Xi.Name = "Xi"
+        Me.Xi.ReadOnly = True
+        Me.Xi.ToolTipText = "Mass Fraction of Component in Liquid"
+        Me.Xi.Width = 60
         '
-        'Eighteen
+        'Yi
         '
         DataGridViewCellStyle143.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleRight
         DataGridViewCellStyle143.BackColor = System.Drawing.Color.Silver
         DataGridViewCellStyle143.Format = "N4"
         DataGridViewCellStyle143.NullValue = Nothing
-        Me.Eighteen.DefaultCellStyle = DataGridViewCellStyle143
-        Me.Eighteen.HeaderText = "Y(i)"
-        Me.Eighteen.Name = "Eighteen"
-        Me.Eighteen.ReadOnly = True
-        Me.Eighteen.ToolTipText = "Mass Fraction of Component in Vapour"
-        Me.Eighteen.Width = 60
+        Me.Yi.DefaultCellStyle = DataGridViewCellStyle143
+        Me.Yi.HeaderText = "Y(i)"
+        Me.Yi.Name = "Yi"
+        Me.Yi.ReadOnly = True
+        Me.Yi.ToolTipText = "Mass Fraction of Component in Vapour"
+        Me.Yi.Width = 60
         '
         'Label8
         '
@@ -509,10 +509,10 @@ Partial Class Form2_Calculation_of_boiling_point_of_oil_fractions
     Friend WithEvents X_Fi As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents Pi As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents Kpi As System.Windows.Forms.DataGridViewTextBoxColumn
-    Friend WithEvents Thirteen As System.Windows.Forms.DataGridViewTextBoxColumn
-    Friend WithEvents Forteen As System.Windows.Forms.DataGridViewTextBoxColumn
-    Friend WithEvents Sixteen As System.Windows.Forms.DataGridViewTextBoxColumn
-    Friend WithEvents Eighteen As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents X_i As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Y_i As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Xi As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Yi As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents Label10 As System.Windows.Forms.Label
     Friend WithEvents Label11 As System.Windows.Forms.Label
     Friend WithEvents Label12 As System.Windows.Forms.Label
