@@ -18,7 +18,7 @@ Public Class Form2_Calculation_of_boiling_point_of_oil_fractions
             DataGridView1.Rows(N1 + 1).Cells(0).Value = "SUM :"
         End If
     End Sub
-    Private Sub Button_Calculate_e__Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Calculate.Click
+    Private Sub Button_Calculate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Calculate.Click
 
 #Region "It is step 3. Calculate mole fraction of components Xf(i) in composition "
         Dim N As Integer = CInt(TextBox_Components_N.Text) - 1
@@ -249,9 +249,9 @@ Public Class Form2_Calculation_of_boiling_point_of_oil_fractions
 
     End Sub
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Data.Click
-        Dim Sicholar_K() As Single = {233.0F, 262.0F, 302.0F, 346.0F, 391.0F, 440.0F, 500.0F, 573.0F, 650.0F, 705.0F}
-        Dim Fraction_1() As Single = {0.012F, 0.033F, 0.057F, 0.093F, 0.115F, 0.105F, 0.15F, 0.145F, 0.12F, 0.17F}
+    Private Sub Button_Data_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Data.Click
+        Dim MolecularMass() As Single = {233.0F, 262.0F, 302.0F, 346.0F, 391.0F, 440.0F, 500.0F, 573.0F, 650.0F, 705.0F}
+        Dim MassFraction() As Single = {0.012F, 0.033F, 0.057F, 0.093F, 0.115F, 0.105F, 0.15F, 0.145F, 0.12F, 0.17F}
         Dim Temperature() As Single = {289.0F, 321.0F, 361.0F, 401.0F, 440.0F, 480.0F, 525.0F, 575.0F, 625.0F, 680.0F}
         Dim Density() As Single = {0.859F, 0.873F, 0.88F, 0.905F, 0.918F, 0.93F, 0.944F, 0.969F, 0.989F, 1.053F}
 
@@ -261,8 +261,8 @@ Public Class Form2_Calculation_of_boiling_point_of_oil_fractions
         TextBox_T_of_feeding_zone.Text = "400"
         TextBox_Pressure_System.Text = "17300"
         For I = 0 To 9
-            DataGridView1.Rows(I).Cells(1).Value = Sicholar_K(I)
-            DataGridView1.Rows(I).Cells(2).Value = Fraction_1(I)
+            DataGridView1.Rows(I).Cells(1).Value = MolecularMass(I)
+            DataGridView1.Rows(I).Cells(2).Value = MassFraction(I)
             DataGridView1.Rows(I).Cells(3).Value = Temperature(I)
             DataGridView1.Rows(I).Cells(4).Value = Density(I)
         Next
