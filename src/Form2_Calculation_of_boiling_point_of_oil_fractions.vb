@@ -57,16 +57,16 @@ Public Class Form2_Calculation_of_boiling_point_of_oil_fractions
 #Region "It is step 4. Calculate saturated vapour pressure P(i) for each component i "
         ' CInt rounds the feed temperature to whole degrees before it enters the formula.
         Dim T_of_feeding_zone As Integer = CInt(TextBox_T_of_feeding_zone.Text)
-        Dim Density(N), Temperature(N), Pi(N), C As Single
+        Dim Function_of_Ti(N), Temperature(N), Pi(N), C As Single
 
         ' C is the feed temperature's value of the same function of temperature in °C (plus 273)
         ' that is applied to each T(i) below; when the feed temperature equals T(i) the ratio C /
-        ' Density is 1 and P(i) comes out as exactly 100000 Pa.
+        ' Function_of_Ti is 1 and P(i) comes out as exactly 100000 Pa.
         C = (1250.0 / ((((T_of_feeding_zone + 273) ^ 2.0 + 108000.0) ^ 0.5) - 307.6)) - 1.0
         For I = 0 To N
             Temperature(N) = DataGridView1.Rows(I).Cells(3).Value
-            Density(N) = (1250.0 / ((((Temperature(N) + 273) ^ 2.0 + 108000.0) ^ 0.5) - 307.6)) - 1.0
-            Pi(N) = 10 ^ 5 * Math.Exp(6.172 * (1 - (C / Density(N))))
+            Function_of_Ti(N) = (1250.0 / ((((Temperature(N) + 273) ^ 2.0 + 108000.0) ^ 0.5) - 307.6)) - 1.0
+            Pi(N) = 10 ^ 5 * Math.Exp(6.172 * (1 - (C / Function_of_Ti(N))))
             DataGridView1.Rows(I).Cells(6).Value = Pi(N)
         Next
 #End Region
@@ -99,8 +99,8 @@ Public Class Form2_Calculation_of_boiling_point_of_oil_fractions
             D9 = 0
             For I = 0 To N
                 Temperature(N) = DataGridView1.Rows(I).Cells(3).Value
-                Density(N) = (1250.0 / ((((Temperature(N) + 273) ^ 2.0 + 108000.0) ^ 0.5) - 307.6)) - 1.0
-                Pi(N) = 10 ^ 5 * Math.Exp(6.172 * (1 - (C / Density(N))))
+                Function_of_Ti(N) = (1250.0 / ((((Temperature(N) + 273) ^ 2.0 + 108000.0) ^ 0.5) - 307.6)) - 1.0
+                Pi(N) = 10 ^ 5 * Math.Exp(6.172 * (1 - (C / Function_of_Ti(N))))
                 Ki(N) = Pi(N) / Pressure
                 Xfi_New(N) = CSng(DataGridView1.Rows(I).Cells(5).Value)
                 D9 = D9 + (Ki(N) * Xfi_New(N))
@@ -122,8 +122,8 @@ Public Class Form2_Calculation_of_boiling_point_of_oil_fractions
             D10 = 0
             For I = 0 To N
                 Temperature(N) = DataGridView1.Rows(I).Cells(3).Value
-                Density(N) = (1250.0 / ((((Temperature(N) + 273) ^ 2.0 + 108000.0) ^ 0.5) - 307.6)) - 1.0
-                Pi(N) = 10 ^ 5 * Math.Exp(6.172 * (1 - (C / Density(N))))
+                Function_of_Ti(N) = (1250.0 / ((((Temperature(N) + 273) ^ 2.0 + 108000.0) ^ 0.5) - 307.6)) - 1.0
+                Pi(N) = 10 ^ 5 * Math.Exp(6.172 * (1 - (C / Function_of_Ti(N))))
                 Ki(N) = Pi(N) / Pressure
                 Xfi_New(N) = CSng(DataGridView1.Rows(I).Cells(5).Value)
                 D10 = D10 + (Xfi_New(N) / Ki(N))
@@ -160,12 +160,12 @@ Public Class Form2_Calculation_of_boiling_point_of_oil_fractions
 #End Region
 
 #Region "It is Step 6: Determine the mole part of vapour phase by trial and error "
-        Dim Molar_part_B, A, D, Phase_Eq_Constant As Single
+        Dim Molar_part_B, A, D, Trial_Molar_part As Single
         ' Trial vaporised mole share e from 0.01 to 0.99 in steps of 0.0001; it stops at the first
         ' e where the liquid fractions X'f(i)/(1+e(Kp(i)-1)) sum to 1 within ±0.0001, otherwise
         ' Molar_part_B keeps the last trial value.
-        For Phase_Eq_Constant = 0.01 To 0.99 Step 0.0001
-            Molar_part_B = Phase_Eq_Constant
+        For Trial_Molar_part = 0.01 To 0.99 Step 0.0001
+            Molar_part_B = Trial_Molar_part
             A = 0
             D = 0
             For I = 0 To N
@@ -177,7 +177,7 @@ Public Class Form2_Calculation_of_boiling_point_of_oil_fractions
             If D > 0.9999 And D < 1.0001 Then
                 ' Any value above 0.99 ends the For loop while Molar_part_B keeps the matching
                 ' share.
-                Phase_Eq_Constant = 1.0
+                Trial_Molar_part = 1.0
             End If
         Next
 #End Region
