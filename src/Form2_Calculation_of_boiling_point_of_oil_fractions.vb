@@ -274,23 +274,23 @@ Public Class Form2_Calculation_of_boiling_point_of_oil_fractions
         ' "SUM :" label is written at the end without values.
         N1 = DataGridView1.Rows.Count - 1
         ' Every write appends, so repeated reports accumulate in the same file.
-        My.Computer.FileSystem.WriteAllText(TextBox_Path.Text, (Chr(13) & Chr(10)), True)
+        My.Computer.FileSystem.WriteAllText(TextBox_Path.Text, vbCrLf, True)
         My.Computer.FileSystem.WriteAllText(TextBox_Path.Text, (" No     M(i)    Xf(i)     T(i)          d(i)     X'f(i)          P(i)           Kp(i)     X'(i)          Y'(i)            X(i)           Y(i)"), True)
-        My.Computer.FileSystem.WriteAllText(TextBox_Path.Text, (Chr(13) & Chr(10)), True)
+        My.Computer.FileSystem.WriteAllText(TextBox_Path.Text, vbCrLf, True)
         My.Computer.FileSystem.WriteAllText(TextBox_Path.Text, ("---------------------------------------------------------------------------------------------------------------------------------------------"), True)
-        My.Computer.FileSystem.WriteAllText(TextBox_Path.Text, (Chr(13) & Chr(10)), True)
+        My.Computer.FileSystem.WriteAllText(TextBox_Path.Text, vbCrLf, True)
         For I = 0 To N1 - 1
             For I1 = 0 To 11
                 A = DataGridView1.Rows(I).Cells(I1).Value
                 My.Computer.FileSystem.WriteAllText(TextBox_Path.Text, (A), True)
-                My.Computer.FileSystem.WriteAllText(TextBox_Path.Text, (Chr(9)), True)
+                My.Computer.FileSystem.WriteAllText(TextBox_Path.Text, vbTab, True)
             Next I1
-            My.Computer.FileSystem.WriteAllText(TextBox_Path.Text, (Chr(13) & Chr(10)), True)
+            My.Computer.FileSystem.WriteAllText(TextBox_Path.Text, vbCrLf, True)
         Next I
         My.Computer.FileSystem.WriteAllText(TextBox_Path.Text, ("---------------------------------------------------------------------------------------------------------------------------------------------"), True)
-        My.Computer.FileSystem.WriteAllText(TextBox_Path.Text, (Chr(13) & Chr(10)), True)
+        My.Computer.FileSystem.WriteAllText(TextBox_Path.Text, vbCrLf, True)
         My.Computer.FileSystem.WriteAllText(TextBox_Path.Text, ("SUM :"), True)
-        My.Computer.FileSystem.WriteAllText(TextBox_Path.Text, (Chr(9)), True)
+        My.Computer.FileSystem.WriteAllText(TextBox_Path.Text, vbTab, True)
     End Sub
 
 
