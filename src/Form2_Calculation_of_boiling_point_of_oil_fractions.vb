@@ -316,10 +316,9 @@ Public Class Form2_Calculation_of_boiling_point_of_oil_fractions
             "000-555-0101")
     )
 )
-        Dim contacts1 = contacts
-        Console.WriteLine("Name: " & contacts1.Descendants("name").Value)
+        Console.WriteLine("Name: " & contacts.Descendants("name").Value)
         Dim phoneTypes As New XElement("phoneTypes",
-                                       (From phone In contacts1.Descendants("phone")
+                                       (From phone In contacts.Descendants("phone")
                                         Select New XElement("type", phone.@type)))
         Console.WriteLine(phoneTypes)
     End Sub
