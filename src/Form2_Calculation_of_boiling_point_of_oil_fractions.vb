@@ -85,7 +85,7 @@ Public Class Form2_Calculation_of_boiling_point_of_oil_fractions
 #End Region
 
 
-#Region "step 1.1.2. Find Limited Stage  "
+#Region "Find the boiling range of the mixture: Begin and End  "
         Dim Temperature_Step As Integer
         Dim D9 As Single = 0
         Dim T_Begin_B As Integer = CInt(DataGridView1.Rows(0).Cells(3).Value)
